@@ -1,0 +1,6 @@
+''' <summary>
+''' OK and Cancel end a modal ShowDialog through their DialogResult settings.
+''' </summary>
+Public Class Login
+
+End Class
