@@ -1,5 +1,18 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Admin
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1768,6 +1781,69 @@ Partial Class Admin
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
+    End Sub
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents fileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents newToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents exitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents editToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents undoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents copyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pasteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents selectAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProjectsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupProjectsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RolesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UsersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ActionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents helpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents aboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents newToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cutToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents copyToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents pasteToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents UndoToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AddToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents UpdateToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DeleteToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripDate As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents pnlBackground As System.Windows.Forms.Panel
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents pnlNavigationBackground As System.Windows.Forms.Panel
+    Friend WithEvents pnlNavigationCurrentViewOptions As System.Windows.Forms.Panel
+    Friend WithEvents optOption4 As System.Windows.Forms.RadioButton
+    Friend WithEvents optOption3 As System.Windows.Forms.RadioButton
+    Friend WithEvents optOption2 As System.Windows.Forms.RadioButton
+    Friend WithEvents optOption1 As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlNavigationCurrentView As System.Windows.Forms.Panel
+    Friend WithEvents lblCurrentView As System.Windows.Forms.Label
+    Friend WithEvents pnlNavigationCurrentScreen As System.Windows.Forms.Panel
+    Friend WithEvents lblScreen As System.Windows.Forms.Label
+    Friend WithEvents imgScreen As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlNavigationTitle As System.Windows.Forms.Panel
+    Friend WithEvents lblAllScreens As System.Windows.Forms.Label
+    Friend WithEvents pnlCurrentScreen As System.Windows.Forms.Panel
+    Friend WithEvents lblCurrentScreen As System.Windows.Forms.Label
+
+    Dim imgCurrentNavImage As Image
+
+    Public Sub New()
+        InitializeComponent()
     End Sub
 
 End Class

@@ -311,7 +311,7 @@ Partial Public Class Admin
     ''' Each AddHandler adds another subscription. Running this more than once would make every
     ''' navigation event call its handler once per run.
     ''' </summary>
-    Private Sub Admin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Admin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Add event handlers
         AddHandler pnlNavProjects.MouseEnter, AddressOf NavigationPanel_MouseEnter
         AddHandler pnlNavGroups.MouseEnter, AddressOf NavigationPanel_MouseEnter
