@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Installs what is missing, builds, tests and starts the programs (see README.md).
 #   bash run.sh test           install, build all three parts and run the tests
+#   bash run.sh replenish      start the Replenish System for Aircraft Spare Parts
 #   bash run.sh timetracker    start the Time Tracker
 set -euo pipefail
 cd "$(dirname "$0")"
@@ -38,19 +39,28 @@ case "${1:-}" in
   test)
     install
     build 001_ReplenishSystemforAircraftParts/src/ReplenishSystemforAircraftParts.vbproj
+    build tests/Replenish.Tests/Replenish.Tests.vbproj
     build tests/TimeTracker.Tests/TimeTracker.Tests.vbproj
-    mariadb -e "DROP DATABASE IF EXISTS Proj1_Test" 2>/dev/null || true
+    mariadb -e "DROP DATABASE IF EXISTS Proj1SQL_Test; DROP DATABASE IF EXISTS Proj1_Test" 2>/dev/null || true
+    database Proj1SQL_Test 002_ReplenishSystemforAircraftParts/src/Proj1SQL.sql
     database Proj1_Test 003_TimeTracker/src/Proj1.sql
-    status=0
-    on_display mono tests/TimeTracker.Tests/bin/Debug/TimeTracker.Tests.exe | tee /tmp/timetracker-tests.log || status=1
-    grep -h 'Total:' /tmp/*-tests.log | sed 's/[^0-9]*\([0-9]*\)[^0-9]*\([0-9]*\)[^0-9]*\([0-9]*\)[^0-9]*\([0-9]*\).*/\1 \2 \3 \4/' |
+    status=0 logs=$(mktemp -d)
+    for t in Replenish TimeTracker; do
+      on_display mono tests/$t.Tests/bin/Debug/$t.Tests.exe | tee "$logs/$t.log" || status=1
+    done
+    grep -h 'Total:' "$logs"/*.log | sed 's/[^0-9]*\([0-9]*\)[^0-9]*\([0-9]*\)[^0-9]*\([0-9]*\)[^0-9]*\([0-9]*\).*/\1 \2 \3 \4/' |
       awk '{t+=$1; f+=$2+$3; s+=$4} END {printf "%d passed, %d failed, %d skipped\n", t-f-s, f, s}'
     exit $status ;;
+  replenish)
+    install
+    database Proj1SQL 002_ReplenishSystemforAircraftParts/src/Proj1SQL.sql
+    build 002_ReplenishSystemforAircraftParts/src/ReplenishSystemforAircraftParts.vbproj
+    cd 002_ReplenishSystemforAircraftParts/src/bin/Debug && on_display mono ReplenishSystemforAircraftParts.exe ;;
   timetracker)
     install
     database Proj1 003_TimeTracker/src/Proj1.sql
     build 003_TimeTracker/src/TimeTracker.vbproj
     cd 003_TimeTracker/src/bin/Debug && on_display mono TimeTracker.exe ;;
   *)
-    sed -n '2,5p' "$0"; exit 2 ;;
+    sed -n '2,6p' "$0"; exit 2 ;;
 esac

@@ -11,6 +11,8 @@ Partial Public Class Admin
         'This sub is used to dock every panel on the main form
 
         objPanel.Dock = DockStyle.Fill
+        'Mono does not always move an undocked panel's window off the screen, so the docked one goes in front
+        objPanel.BringToFront()
 
         'Show all search options
         optOption1.Visible = True

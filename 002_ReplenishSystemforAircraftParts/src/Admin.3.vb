@@ -158,8 +158,8 @@ Partial Public Class Admin
                 .InitializeCommand()
                 .OpenConnection()
                 .DataReader = .Command.ExecuteReader()
+                lvwParts.Items.Clear()
                 If .DataReader.HasRows Then
-                    lvwParts.Items.Clear()
 
                     While .DataReader.Read()
                         Dim objItem As New ListViewItem()

@@ -538,3 +538,24 @@ Public Class Proj1SQLDataSet
         End Property
     End Class
 End Class
+
+Namespace Proj1SQLDataSetTableAdapters
+
+    '''<summary>
+    '''Fills Proj1SQLDataSet.Projects with the name of every part, from the database that
+    '''My.Settings.Proj1SQLConnectionString names.
+    '''</summary>
+    Partial Public Class ProjectsTableAdapter
+        Inherits Global.System.ComponentModel.Component
+
+        Public Property ClearBeforeFill() As Boolean = True
+
+        Public Overridable Function Fill(ByVal dataTable As Proj1SQLDataSet.ProjectsDataTable) As Integer
+            Using connection As New MySqlConnection(My.Settings.Proj1SQLConnectionString), _
+                  adapter As New MySqlDataAdapter("SELECT PartName FROM Projects ORDER BY PartName", connection)
+                If Me.ClearBeforeFill Then dataTable.Clear()
+                Return adapter.Fill(dataTable)
+            End Using
+        End Function
+    End Class
+End Namespace

@@ -47,6 +47,8 @@ Partial Public Class Admin
 
         ' Dock the current panel to the screen panel set
         objPanel.Dock = DockStyle.Fill
+        ' Mono does not always move an undocked panel's window off the screen, so the docked one goes in front.
+        objPanel.BringToFront()
 
         ' Set all Options controls to visible
         optOption1.Visible = True

@@ -29,9 +29,4 @@ Public Module Dialogs
             End If
         Next
     End Sub
-
-    ''' <summary>Raises a control's Click event, as a mouse click on it does.</summary>
-    Public Sub ClickOn(ByVal objControl As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(objControl, New Object() {EventArgs.Empty})
-    End Sub
 End Module

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The Time Tracker's Admin screen, created as MainEntry creates it, against its database.
 ''' </summary>
@@ -15,25 +13,6 @@ Public Class AdminTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         objAdmin.Dispose()
-    End Sub
-
-    Private Function Item(ByVal objList As ListView, ByVal strText As String) As ListViewItem
-        Return objList.Items.Cast(Of ListViewItem)().SingleOrDefault(Function(i) i.Text = strText)
-    End Function
-
-    Private Sub Choose(ByVal objList As ListView, ByVal strText As String)
-        objList.SelectedItems.Clear()
-        Item(objList, strText).Selected = True
-        Assert.Empty(DialogsShownBy(Sub() ClickOn(objList)))
-    End Sub
-
-    Private Sub Run(ByVal objButton As ToolStripItem)
-        Assert.Empty(DialogsShownBy(Sub() objButton.PerformClick()))
-    End Sub
-
-    Private Sub Raise(ByVal objControl As Control, ByVal strEvent As String)
-        GetType(Control).GetMethod("On" & strEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(objControl, _
-            New Object() {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
     End Sub
 
     <Fact> Public Sub LoadFillsTheProjectsAndSaysReady()
@@ -65,6 +44,7 @@ Public Class AdminTests
 
         objAdmin.ProjectsToolStripMenuItem.PerformClick()
         Assert.Equal(DockStyle.Fill, objAdmin.pnlProjects.Dock)
+        Assert.Equal(0, objAdmin.pnlScreens.Controls.GetChildIndex(objAdmin.pnlProjects))
         Assert.Equal("Projects", objAdmin.lblScreen.Text)
         Assert.True(objAdmin.optOption3.Checked)
         Assert.True(objAdmin.optOption4.Visible)
