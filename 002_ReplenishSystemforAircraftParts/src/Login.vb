@@ -1,15 +1,15 @@
 Imports System.Data.OleDb
 
 Public Class Login
-    Dim conn As New OleDbConnection()
+    Dim conn As New MySqlConnection(WDABase.ConnectionString)
 
     Sub login()
         Dim txtName As String = txtLoginName.Text.Trim()
         Dim txtPwd As String = txtLoginPassword.Text.Trim()
-        Dim myCon As New OleDbConnection(conn.ConnectionString)
-        Dim myCmd As New OleDbCommand("SELECT COUNT(*) FROM Users WHERE Login = @Login AND Password = @Password", myCon)
+        Dim myCon As New MySqlConnection(conn.ConnectionString)
+        Dim myCmd As New MySqlCommand("SELECT COUNT(*) FROM Users WHERE Login = @Login AND Password = @Password", myCon)
         With myCmd.Parameters
-            .AddWithValue("@UserID", txtName)
+            .AddWithValue("@Login", txtName)
             .AddWithValue("@Password", txtPwd)
         End With
         myCon.Open()

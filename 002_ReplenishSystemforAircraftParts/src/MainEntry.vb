@@ -1,9 +1,6 @@
 Public Class MainEntry
 
     Public Shared Sub Main()
-        Dim f As New Admin
-        f.ShowDialog()
-        f.Dispose()
-        f = Nothing
+        Application.Run(Login)
     End Sub
 End Class
