@@ -46,7 +46,7 @@ case "${1:-}" in
     database Proj1_Test 003_TimeTracker/src/Proj1.sql
     status=0 logs=$(mktemp -d)
     for t in Replenish TimeTracker; do
-      on_display mono tests/$t.Tests/bin/Debug/$t.Tests.exe | tee "$logs/$t.log" || status=1
+      on_display timeout 900 mono tests/$t.Tests/bin/Debug/$t.Tests.exe | tee "$logs/$t.log" || status=1
     done
     grep -h 'Total:' "$logs"/*.log | sed 's/[^0-9]*\([0-9]*\)[^0-9]*\([0-9]*\)[^0-9]*\([0-9]*\)[^0-9]*\([0-9]*\).*/\1 \2 \3 \4/' |
       awk '{t+=$1; f+=$2+$3; s+=$4} END {printf "%d passed, %d failed, %d skipped\n", t-f-s, f, s}'

@@ -46,7 +46,7 @@ Public Class WDABase
     ''' <summary>
     ''' Runs the procedure named by SQL and fills its rows into a table of the given name.
     ''' </summary>
-    Public Sub FillDataSet(ByRef objDataSet As DataSet, ByVal TableName As String)
+    Public Sub FillDataSet(ByVal objDataSet As DataSet, ByVal TableName As String)
         InitializeCommand()
         Using objAdapter As New MySqlDataAdapter(Command)
             objAdapter.Fill(objDataSet, TableName)

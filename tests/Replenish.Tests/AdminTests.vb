@@ -2,18 +2,7 @@
 ''' The Replenish System's Admin screen, created as the program creates it, against its database.
 ''' </summary>
 Public Class AdminTests
-    Implements IDisposable
-
-    Private ReadOnly objAdmin As New Admin
-    Private ReadOnly strName As String = "Test " & Guid.NewGuid.ToString("N").Substring(0, 8)
-
-    Public Sub New()
-        Assert.Empty(DialogsShownBy(Sub() objAdmin.Show()))
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        objAdmin.Dispose()
-    End Sub
+    Inherits AdminTestBase(Of Admin)
 
     <Fact> Public Sub LoadFillsPartsOrdersAndUsers()
         Scalar("INSERT INTO Projects VALUES (?, ?, 'PC-1', 'loaded', 4, NOW())", Guid.NewGuid, strName)

@@ -2,18 +2,7 @@
 ''' The Time Tracker's Admin screen, created as MainEntry creates it, against its database.
 ''' </summary>
 Public Class AdminTests
-    Implements IDisposable
-
-    Private ReadOnly objAdmin As New Admin
-    Private ReadOnly strName As String = "Test " & Guid.NewGuid.ToString("N").Substring(0, 8)
-
-    Public Sub New()
-        Assert.Empty(DialogsShownBy(Sub() objAdmin.Show()))
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        objAdmin.Dispose()
-    End Sub
+    Inherits AdminTestBase(Of Admin)
 
     <Fact> Public Sub LoadFillsTheProjectsAndSaysReady()
         Scalar("INSERT INTO Projects (PartID, PartName, PartDescription, SequenceNumber) VALUES (?, ?, 'loaded', 4)", Guid.NewGuid, strName)
