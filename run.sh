@@ -16,13 +16,18 @@ install() {
   fi
 }
 
-# database NAME SCHEMA: starts MariaDB if it is not running, creates the database and the
-# programs' user, and loads the schema (which keeps the data already there).
-database() {
+# server: starts MariaDB if it is not running.
+server() {
   if ! mysqladmin ping >/dev/null 2>&1; then
     service mariadb start >/dev/null 2>&1 || (mysqld_safe >/dev/null 2>&1 &)
     for _ in $(seq 30); do mysqladmin ping >/dev/null 2>&1 && break; sleep 1; done
   fi
+}
+
+# database NAME SCHEMA: starts MariaDB if it is not running, creates the database and the
+# programs' user, and loads the schema (which keeps the data already there).
+database() {
+  server
   mariadb -e "CREATE DATABASE IF NOT EXISTS $1; CREATE USER IF NOT EXISTS 'proj1'@'localhost' IDENTIFIED BY 'proj1';
     GRANT ALL ON $1.* TO 'proj1'@'localhost';"
   mariadb "$1" < "$2"
@@ -41,7 +46,8 @@ case "${1:-}" in
     build 001_ReplenishSystemforAircraftParts/src/ReplenishSystemforAircraftParts.vbproj
     build tests/Replenish.Tests/Replenish.Tests.vbproj
     build tests/TimeTracker.Tests/TimeTracker.Tests.vbproj
-    mariadb -e "DROP DATABASE IF EXISTS Proj1SQL_Test; DROP DATABASE IF EXISTS Proj1_Test" 2>/dev/null || true
+    server
+    mariadb -e "DROP DATABASE IF EXISTS Proj1SQL_Test; DROP DATABASE IF EXISTS Proj1_Test"
     database Proj1SQL_Test 002_ReplenishSystemforAircraftParts/src/Proj1SQL.sql
     database Proj1_Test 003_TimeTracker/src/Proj1.sql
     status=0 logs=$(mktemp -d)
