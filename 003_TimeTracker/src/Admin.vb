@@ -356,13 +356,15 @@ Partial Public Class Admin
 
         ' Now, show the form and set users active screens.
         Me.Show()
+        ProjectsToolStripMenuItem.PerformClick()
 
         ' Show alone only queues painting. Refresh paints the form and the "Loading..." status
         ' now, before LoadProjects runs on the same thread.
         Me.Refresh()
 
-        ' Load the Projects.
+        ' Load the Projects and the Groups.
         LoadProjects()
+        LoadGroups()
 
         ' Finished loading everything.
         ToolStripStatus.Text = "Ready"

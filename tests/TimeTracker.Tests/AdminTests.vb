@@ -4,13 +4,23 @@
 Public Class AdminTests
     Inherits AdminTestBase(Of Admin)
 
-    <Fact> Public Sub LoadFillsTheProjectsAndSaysReady()
+    <Fact> Public Sub LoadOpensTheProjectsScreenWithProjectsAndGroupsAndSaysReady()
         Scalar("INSERT INTO Projects (PartID, PartName, PartDescription, SequenceNumber) VALUES (?, ?, 'loaded', 4)", Guid.NewGuid, strName)
+        Scalar("INSERT INTO `Groups` (OrderID, OrderName, OrderDescription) VALUES (?, ?, 'stored')", Guid.NewGuid, strName)
         Using objNew As New Admin
             Assert.Empty(DialogsShownBy(Sub() objNew.Show()))
             Assert.Equal("loaded", Item(objNew.lvwProjects, strName).SubItems(1).Text)
+            Assert.Equal("stored", Item(objNew.lvwGroups, strName).SubItems(1).Text)
+            Assert.Contains(strName, objNew.cboUserGroup.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("OrderName"))))
             Assert.Equal("Ready", objNew.ToolStripStatus.Text)
             Assert.Equal(CStr(Date.Today), objNew.ToolStripDate.Text)
+
+            Assert.Equal(DockStyle.Fill, objNew.pnlProjects.Dock)
+            Assert.Equal(0, objNew.pnlScreens.Controls.GetChildIndex(objNew.pnlProjects))
+            objNew.txtProjectName.Text = strName & "b"
+            objNew.txtSequenceNumber.Text = "5"
+            Run(objNew.AddToolStripMenuItem)
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Projects WHERE PartName = ?", strName & "b")))
         End Using
     End Sub
 
