@@ -68,10 +68,12 @@ Partial Public Class Admin
                         intRowsAffected = .Command.ExecuteNonQuery()
                         .CloseConnection()
                         If intRowsAffected = 0 Then Throw New Exception("Update User Failed")
+                        txtUserID.Text = String.Empty
                         txtLogin.Text = String.Empty
                         txtFirstName.Text = String.Empty
                         txtLastName.Text = String.Empty
                         txtPassword.Text = String.Empty
+                        txtUserUpdateDate.Text = String.Empty
                         Call LoadUsers()
                     End With
             End Select

@@ -113,6 +113,9 @@ Public Class AdminTests
         objAdmin.txtLastName.Text = "Lovelace"
         Run(objAdmin.UpdateToolStripButton)
         Assert.Equal("Lovelace", Item(objAdmin.lvwUsers, strName).SubItems(2).Text)
+        Assert.Equal("", objAdmin.txtUserID.Text & objAdmin.txtUserUpdateDate.Text)
+        Assert.Single(DialogsShownBy(Sub() objAdmin.UpdateToolStripButton.PerformClick()))
+        Assert.Equal(strName, Scalar("SELECT Login FROM Users WHERE UserID = ?", strID))
 
         Choose(objAdmin.lvwUsers, strName)
         Run(objAdmin.DeleteToolStripButton)
