@@ -759,7 +759,7 @@ Partial Public Class Admin
                         objData.InitializeCommand()
                         objData.AddParameter("@UserID", OleDbType.Guid, 16, Guid.NewGuid())
                         objData.AddParameter("@Login", OleDbType.VarChar, 50, txtLogin.Text)
-                        objData.AddParameter("@Password", OleDbType.VarChar, 12, txtPassword.Text)
+                        objData.AddParameter("@Password", OleDbType.VarChar, 64, Login.HashPassword(txtPassword.Text))
                         objData.AddParameter("@FirstName", OleDbType.VarChar, 50, txtFirstName.Text)
                         objData.AddParameter("@LastName", OleDbType.VarChar, 50, txtLastName.Text)
                         objData.OpenConnection()

@@ -60,7 +60,7 @@ Partial Public Class Admin
                         .SQL = "usp_UpdateUser"
                         .InitializeCommand()
                         .AddParameter("@Login", OleDb.OleDbType.VarChar, 50, txtLogin.Text)
-                        .AddParameter("@Password", OleDb.OleDbType.VarChar, 12, txtPassword.Text)
+                        .AddParameter("@Password", OleDb.OleDbType.VarChar, 64, If(txtPassword.Text = String.Empty, String.Empty, Login.HashPassword(txtPassword.Text)))
                         .AddParameter("@FirstName", OleDb.OleDbType.VarChar, 50, txtFirstName.Text)
                         .AddParameter("@LastName", OleDb.OleDbType.VarChar, 50, txtLastName.Text)
                         .AddParameter("@UserID", OleDb.OleDbType.Guid, 16, New Guid(txtUserID.Text))
@@ -312,7 +312,7 @@ Partial Public Class Admin
                     txtLogin.Text = .DataReader.Item("Login")
                     txtFirstName.Text = .DataReader.Item("FirstName")
                     txtLastName.Text = .DataReader.Item("LastName")
-                    txtPassword.Text = .DataReader.Item("Password")
+                    txtPassword.Text = String.Empty
                     txtUserUpdateDate.Text = Format(.DataReader.Item("LastUpdateDate"), "g")
                 End If
                 .DataReader.Close()

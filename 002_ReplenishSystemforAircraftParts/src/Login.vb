@@ -7,24 +7,45 @@ Public Class Login
         Dim txtName As String = txtLoginName.Text.Trim()
         Dim txtPwd As String = txtLoginPassword.Text.Trim()
         Dim myCon As New MySqlConnection(conn.ConnectionString)
-        Dim myCmd As New MySqlCommand("SELECT COUNT(*) FROM Users WHERE Login = @Login AND Password = @Password", myCon)
+        Dim myCmd As New MySqlCommand("SELECT Password FROM Users WHERE Login = @Login", myCon)
         With myCmd.Parameters
             .AddWithValue("@Login", txtName)
-            .AddWithValue("@Password", txtPwd)
         End With
-        myCon.Open()
         Dim ok As Boolean = False
-        If CInt(myCmd.ExecuteScalar()) = 0 Then
-            MsgBox("You have not entered the correct password.")
-        Else
-            ok = True
-        End If
-        myCon.Close()
+        Try
+            myCon.Open()
+            Dim myReader As MySqlDataReader = myCmd.ExecuteReader()
+            While myReader.Read()
+                If VerifyPassword(txtPwd, myReader.GetString(0)) Then ok = True
+            End While
+            If Not ok Then
+                MsgBox("You have not entered the correct password.")
+            End If
+        Catch excError As Exception
+            MsgBox(excError.Message)
+        Finally
+            myCmd.Dispose()
+            myCon.Dispose()
+        End Try
         If ok Then
             Me.Hide()
             Admin.Show()
         End If
     End Sub
+
+    'Passwords are stored as a salted PBKDF2 (SHA-256) hash: Base64 of the 16-byte salt and the 32-byte hash
+    Shared Function HashPassword(ByVal strPassword As String) As String
+        Using objKey As New Rfc2898DeriveBytes(strPassword, 16, 100000, HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(objKey.Salt.Concat(objKey.GetBytes(32)).ToArray())
+        End Using
+    End Function
+
+    Shared Function VerifyPassword(ByVal strPassword As String, ByVal strStored As String) As Boolean
+        Dim bytStored() As Byte = Convert.FromBase64String(strStored)
+        Using objKey As New Rfc2898DeriveBytes(strPassword, bytStored.Take(16).ToArray(), 100000, HashAlgorithmName.SHA256)
+            Return objKey.GetBytes(32).SequenceEqual(bytStored.Skip(16))
+        End Using
+    End Function
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         login()

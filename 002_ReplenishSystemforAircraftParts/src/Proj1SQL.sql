@@ -23,11 +23,14 @@ CREATE TABLE IF NOT EXISTS `Groups` (
 CREATE TABLE IF NOT EXISTS Users (
     UserID CHAR(36) NOT NULL PRIMARY KEY,
     Login VARCHAR(50) NOT NULL,
-    Password VARCHAR(12) NOT NULL,
+    Password VARCHAR(64) NOT NULL,
     FirstName VARCHAR(50) NOT NULL,
     LastName VARCHAR(50) NOT NULL,
     LastUpdateDate DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
 );
+
+-- Passwords are kept as salted hashes (see Login.HashPassword); a table made before gets the wider column.
+ALTER TABLE Users MODIFY Password VARCHAR(64) NOT NULL;
 
 CREATE OR REPLACE PROCEDURE usp_SelectProjects()
     SELECT PartID, PartName, PartCode, SequenceNumber, LastUpdateDate FROM Projects ORDER BY SequenceNumber, PartName;
@@ -63,13 +66,14 @@ CREATE OR REPLACE PROCEDURE usp_SelectUsers()
     SELECT UserID, Login, FirstName, LastName, LastUpdateDate FROM Users ORDER BY Login;
 
 CREATE OR REPLACE PROCEDURE usp_SelectUser(IN UserID_ CHAR(36))
-    SELECT UserID, Login, Password, FirstName, LastName, LastUpdateDate FROM Users WHERE UserID = UserID_;
+    SELECT UserID, Login, FirstName, LastName, LastUpdateDate FROM Users WHERE UserID = UserID_;
 
-CREATE OR REPLACE PROCEDURE usp_InsertUser(IN UserID_ CHAR(36), IN Login_ VARCHAR(50), IN Password_ VARCHAR(12), IN FirstName_ VARCHAR(50), IN LastName_ VARCHAR(50))
+CREATE OR REPLACE PROCEDURE usp_InsertUser(IN UserID_ CHAR(36), IN Login_ VARCHAR(50), IN Password_ VARCHAR(64), IN FirstName_ VARCHAR(50), IN LastName_ VARCHAR(50))
     INSERT INTO Users (UserID, Login, Password, FirstName, LastName) VALUES (UserID_, Login_, Password_, FirstName_, LastName_);
 
-CREATE OR REPLACE PROCEDURE usp_UpdateUser(IN Login_ VARCHAR(50), IN Password_ VARCHAR(12), IN FirstName_ VARCHAR(50), IN LastName_ VARCHAR(50), IN UserID_ CHAR(36))
-    UPDATE Users SET Login = Login_, Password = Password_, FirstName = FirstName_, LastName = LastName_, LastUpdateDate = NOW() WHERE UserID = UserID_;
+-- An empty password keeps the stored one, since the Users screen does not read it back.
+CREATE OR REPLACE PROCEDURE usp_UpdateUser(IN Login_ VARCHAR(50), IN Password_ VARCHAR(64), IN FirstName_ VARCHAR(50), IN LastName_ VARCHAR(50), IN UserID_ CHAR(36))
+    UPDATE Users SET Login = Login_, Password = IF(Password_ = '', Password, Password_), FirstName = FirstName_, LastName = LastName_, LastUpdateDate = NOW() WHERE UserID = UserID_;
 
 CREATE OR REPLACE PROCEDURE usp_DeleteUsers(IN UserID_ CHAR(36))
     DELETE FROM Users WHERE UserID = UserID_;

@@ -106,14 +106,17 @@ Public Class AdminTests
         Run(objAdmin.AddToolStripMenuItem)
 
         Choose(objAdmin.lvwUsers, strName)
-        Assert.Equal("secret", objAdmin.txtPassword.Text)
+        Assert.Equal("", objAdmin.txtPassword.Text)
         Assert.Equal("Byron", objAdmin.txtLastName.Text)
         Dim strID As String = objAdmin.txtUserID.Text
+        Dim strStored As String = Scalar("SELECT Password FROM Users WHERE UserID = ?", strID)
+        Assert.DoesNotContain("secret", strStored)
 
         objAdmin.txtLastName.Text = "Lovelace"
         Run(objAdmin.UpdateToolStripButton)
         Assert.Equal("Lovelace", Item(objAdmin.lvwUsers, strName).SubItems(2).Text)
         Assert.Equal("", objAdmin.txtUserID.Text & objAdmin.txtUserUpdateDate.Text)
+        Assert.Equal(strStored, Scalar("SELECT Password FROM Users WHERE UserID = ?", strID))
         Assert.Single(DialogsShownBy(Sub() objAdmin.UpdateToolStripButton.PerformClick()))
         Assert.Equal(strName, Scalar("SELECT Login FROM Users WHERE UserID = ?", strID))
 

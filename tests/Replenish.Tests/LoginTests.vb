@@ -13,7 +13,7 @@ Public Class LoginTests
     End Sub
 
     <Fact> Public Sub WrongPasswordShowsTheMessageAndLoginStaysUp()
-        Scalar("INSERT INTO Users VALUES (?, 'mechanic', 'right', 'A', 'B', NOW())", Guid.NewGuid)
+        Scalar("INSERT INTO Users VALUES (?, 'mechanic', ?, 'A', 'B', NOW())", Guid.NewGuid, Login.HashPassword("right"))
         objLogin.Show()
         objLogin.txtLoginName.Text = "mechanic"
         objLogin.txtLoginPassword.Text = "wrong"
