@@ -15,8 +15,8 @@ Public Class Login
         Try
             myCon.Open()
             Dim myReader As MySqlDataReader = myCmd.ExecuteReader()
-            While myReader.Read()
-                If VerifyPassword(txtPwd, myReader.GetString(0)) Then ok = True
+            While Not ok AndAlso myReader.Read()
+                ok = VerifyPassword(txtPwd, myReader.GetString(0))
             End While
             If Not ok Then
                 MsgBox("You have not entered the correct password.")
@@ -34,16 +34,19 @@ Public Class Login
     End Sub
 
     'Passwords are stored as a salted PBKDF2 (SHA-256) hash: Base64 of the 16-byte salt and the 32-byte hash
+    Const intSaltSize As Integer = 16
+    Const intHashRounds As Integer = 100000
+
     Shared Function HashPassword(ByVal strPassword As String) As String
-        Using objKey As New Rfc2898DeriveBytes(strPassword, 16, 100000, HashAlgorithmName.SHA256)
+        Using objKey As New Rfc2898DeriveBytes(strPassword, intSaltSize, intHashRounds, HashAlgorithmName.SHA256)
             Return Convert.ToBase64String(objKey.Salt.Concat(objKey.GetBytes(32)).ToArray())
         End Using
     End Function
 
     Shared Function VerifyPassword(ByVal strPassword As String, ByVal strStored As String) As Boolean
         Dim bytStored() As Byte = Convert.FromBase64String(strStored)
-        Using objKey As New Rfc2898DeriveBytes(strPassword, bytStored.Take(16).ToArray(), 100000, HashAlgorithmName.SHA256)
-            Return objKey.GetBytes(32).SequenceEqual(bytStored.Skip(16))
+        Using objKey As New Rfc2898DeriveBytes(strPassword, bytStored.Take(intSaltSize).ToArray(), intHashRounds, HashAlgorithmName.SHA256)
+            Return objKey.GetBytes(32).SequenceEqual(bytStored.Skip(intSaltSize))
         End Using
     End Function
 
