@@ -94,7 +94,7 @@ Partial Public Class Admin
         'Move the selected panel off the main form screen
         objPanel.Dock = DockStyle.None
         objPanel.Location = New Point(5000, 5000)
-        objNavControl.BackgroundImage = imlNavigation.Images(1)
+        objNavControl.BackgroundImage = imlNavigation.Images(ImageUnselected)
 
     End Sub
 
@@ -129,7 +129,7 @@ Partial Public Class Admin
         imgCurrentNavImage = CType(sender.backgroundimage, Image)
 
         'Change the mouse to hand and highlight
-        sender.backgroundimage = imlNavigation.Images(2)
+        sender.backgroundimage = imlNavigation.Images(ImageHighlighted)
         sender.Cursor = Cursors.Hand
 
     End Sub
@@ -147,7 +147,7 @@ Partial Public Class Admin
     Private Sub NavigationPanel_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
 
         'Change the image to highlight the position that the mouse clicked
-        imgCurrentNavImage = imlNavigation.Images(0)
+        imgCurrentNavImage = imlNavigation.Images(ImageSelected)
 
         'Pass in the name of the selected navigation panel
         Navigate(sender.name)
@@ -592,21 +592,21 @@ Partial Public Class Admin
     Private Sub ProjectsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PartsToolStripMenuItem.Click
 
         Navigate("pnlNavParts")
-        pnlNavParts.BackgroundImage = imlNavigation.Images(0)
+        pnlNavParts.BackgroundImage = imlNavigation.Images(ImageSelected)
 
     End Sub
 
     Private Sub GroupsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OrdersToolStripMenuItem.Click
 
         Navigate("pnlNavOrders")
-        pnlNavOrders.BackgroundImage = imlNavigation.Images(0)
+        pnlNavOrders.BackgroundImage = imlNavigation.Images(ImageSelected)
 
     End Sub
 
     Private Sub UsersToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles UsersToolStripMenuItem.Click
 
         Navigate("pnlNavUsers")
-        pnlNavUsers.BackgroundImage = imlNavigation.Images(0)
+        pnlNavUsers.BackgroundImage = imlNavigation.Images(ImageSelected)
 
     End Sub
 
