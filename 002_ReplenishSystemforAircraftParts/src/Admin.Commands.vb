@@ -589,14 +589,14 @@ Partial Public Class Admin
 
 #Region "View"
 
-    Private Sub ProjectsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PartsToolStripMenuItem.Click
+    Private Sub PartsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PartsToolStripMenuItem.Click
 
         Navigate("pnlNavParts")
         pnlNavParts.BackgroundImage = imlNavigation.Images(ImageSelected)
 
     End Sub
 
-    Private Sub GroupsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OrdersToolStripMenuItem.Click
+    Private Sub OrdersToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OrdersToolStripMenuItem.Click
 
         Navigate("pnlNavOrders")
         pnlNavOrders.BackgroundImage = imlNavigation.Images(ImageSelected)
