@@ -740,7 +740,7 @@ Partial Public Class Admin
                         objData.AddParameter("@OrderID", OleDbType.Guid, 16, Guid.NewGuid())
                         objData.AddParameter("@OrderName", OleDbType.VarChar, 50, txtGroupName.Text)
                         objData.AddParameter("@OrderDescription", OleDbType.LongVarChar, txtGroupDescription.Text.Length, txtGroupDescription.Text)
-                        objData.AddParameter("@QunatityUnits", OleDbType.Integer, 500, txtQuantityUnits.Text)
+                        objData.AddParameter("@QuantityUnits", OleDbType.Integer, 500, txtQuantityUnits.Text)
                         objData.AddParameter("@UnitPrice", OleDbType.Numeric, 50, txtOverallCost.Text)
                         objData.OpenConnection()
                         intRowsAffected = objData.Command.ExecuteNonQuery()

@@ -40,7 +40,7 @@ Partial Public Class Admin
                         .InitializeCommand()
                         .AddParameter("@OrderName", OleDb.OleDbType.VarChar, 50, txtGroupName.Text)
                         .AddParameter("@OrderDescription", OleDb.OleDbType.LongVarChar, txtGroupDescription.Text.Length, txtGroupDescription.Text)
-                        .AddParameter("@QunatityUnits", OleDb.OleDbType.Integer, 500, txtQuantityUnits.Text)
+                        .AddParameter("@QuantityUnits", OleDb.OleDbType.Integer, 500, txtQuantityUnits.Text)
                         .AddParameter("@UnitPrice", OleDb.OleDbType.Currency, 50, txtOverallCost.Text)
                         .AddParameter("@OrderID", OleDb.OleDbType.Guid, 16, New Guid(txtGroupID.Text))
                         .OpenConnection()
