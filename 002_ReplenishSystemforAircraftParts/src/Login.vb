@@ -1,22 +1,21 @@
 Imports System.Data.OleDb
 
 Public Class Login
-    Dim conn As New MySqlConnection(WDABase.ConnectionString)
 
     Sub login()
-        Dim txtName As String = txtLoginName.Text.Trim()
-        Dim txtPwd As String = txtLoginPassword.Text.Trim()
-        Dim myCon As New MySqlConnection(conn.ConnectionString)
+        Dim strLoginName As String = txtLoginName.Text.Trim()
+        Dim strLoginPassword As String = txtLoginPassword.Text.Trim()
+        Dim myCon As New MySqlConnection(WDABase.ConnectionString)
         Dim myCmd As New MySqlCommand("SELECT Password FROM Users WHERE Login = @Login", myCon)
         With myCmd.Parameters
-            .AddWithValue("@Login", txtName)
+            .AddWithValue("@Login", strLoginName)
         End With
         Dim ok As Boolean = False
         Try
             myCon.Open()
             Dim myReader As MySqlDataReader = myCmd.ExecuteReader()
             While Not ok AndAlso myReader.Read()
-                ok = VerifyPassword(txtPwd, myReader.GetString(0))
+                ok = VerifyPassword(strLoginPassword, myReader.GetString(0))
             End While
             If Not ok Then
                 MsgBox("You have not entered the correct password.")
