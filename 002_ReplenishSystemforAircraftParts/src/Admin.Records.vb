@@ -1,12 +1,6 @@
 Partial Public Class Admin
     Inherits System.Windows.Forms.Form
 
-#Region "Attributes"
-#End Region
-
-#Region "Code Written by the Form Designer"
-#End Region
-
 #Region "Events"
     Private Sub ActionUpdate()
         Dim objMainDABase As New WDABase
