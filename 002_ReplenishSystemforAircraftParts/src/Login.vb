@@ -34,18 +34,19 @@ Public Class Login
 
     'Passwords are stored as a salted PBKDF2 (SHA-256) hash: Base64 of the 16-byte salt and the 32-byte hash
     Const intSaltSize As Integer = 16
+    Const intHashSize As Integer = 32
     Const intHashRounds As Integer = 100000
 
     Shared Function HashPassword(ByVal strPassword As String) As String
         Using objKey As New Rfc2898DeriveBytes(strPassword, intSaltSize, intHashRounds, HashAlgorithmName.SHA256)
-            Return Convert.ToBase64String(objKey.Salt.Concat(objKey.GetBytes(32)).ToArray())
+            Return Convert.ToBase64String(objKey.Salt.Concat(objKey.GetBytes(intHashSize)).ToArray())
         End Using
     End Function
 
     Shared Function VerifyPassword(ByVal strPassword As String, ByVal strStored As String) As Boolean
         Dim bytStored() As Byte = Convert.FromBase64String(strStored)
         Using objKey As New Rfc2898DeriveBytes(strPassword, bytStored.Take(intSaltSize).ToArray(), intHashRounds, HashAlgorithmName.SHA256)
-            Return objKey.GetBytes(32).SequenceEqual(bytStored.Skip(intSaltSize))
+            Return objKey.GetBytes(intHashSize).SequenceEqual(bytStored.Skip(intSaltSize))
         End Using
     End Function
 
